@@ -1,0 +1,14 @@
+Imports System.Timers
+Imports System.Drawing.Imaging
+Imports System.Data.OleDb
+Partial Public Class Form1
+
+    Inherits System.Windows.Forms.Form
+
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+
+End Class
