@@ -163,105 +163,105 @@ Partial Public Class Form1
             Clipboard.SetDataObject(strText & ChrW(&HE20F), True)
         End Sub
 
-        Private Sub E210_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E210_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E210.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE210), True)
         End Sub
 
-        Private Sub E211_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E211_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E211.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE211), True)
         End Sub
 
-        Private Sub E212_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E212_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E212.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE212), True)
         End Sub
 
-        Private Sub E213_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E213_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E213.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE213), True)
         End Sub
 
-        Private Sub E214_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E214_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E214.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE214), True)
         End Sub
 
-        Private Sub E215_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E215_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E215.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE215), True)
         End Sub
 
-        Private Sub E216_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E216_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E216.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE216), True)
         End Sub
 
-        Private Sub E217_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E217_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E217.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE217), True)
         End Sub
 
-        Private Sub E218_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E218_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E218.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE218), True)
         End Sub
 
-        Private Sub E219_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E219_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E219.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE219), True)
         End Sub
 
-        Private Sub E21A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E21A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E21A.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE21A), True)
         End Sub
 
-        Private Sub E21B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E21B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E21B.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE21B), True)
         End Sub
 
-        Private Sub E21C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E21C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E21C.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE21C), True)
         End Sub
 
-        Private Sub E21D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E21D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E21D.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE21D), True)
         End Sub
 
-        Private Sub E21E_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E21E_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E21E.Click
 
             Call sub_rtn(e)
 
@@ -282,91 +282,91 @@ Partial Public Class Form1
             Clipboard.SetDataObject(strText & ChrW(&HE220), True)
         End Sub
 
-        Private Sub E221_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E221_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E221.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE221), True)
         End Sub
 
-        Private Sub E222_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E222_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E222.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE222), True)
         End Sub
 
-        Private Sub E223_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E223_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E223.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE223), True)
         End Sub
 
-        Private Sub E224_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E224_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E224.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE224), True)
         End Sub
 
-        Private Sub E225_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E225_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E225.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE225), True)
         End Sub
 
-        Private Sub E226_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E226_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E226.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE226), True)
         End Sub
 
-        Private Sub E227_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E227_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E227.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE227), True)
         End Sub
 
-        Private Sub E228_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E228_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E228.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE228), True)
         End Sub
 
-        Private Sub E229_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E229_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E229.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE229), True)
         End Sub
 
-        Private Sub E22A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E22A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E22A.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE22A), True)
         End Sub
 
-        Private Sub E22B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E22B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E22B.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE22B), True)
         End Sub
 
-        Private Sub E22C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E22C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E22C.Click
 
             Call sub_rtn(e)
 
             Clipboard.SetDataObject(strText & ChrW(&HE22C), True)
         End Sub
 
-        Private Sub E22D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E22D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E22D.Click
 
             Call sub_rtn(e)
 
@@ -562,7 +562,7 @@ Partial Public Class Form1
             Clipboard.SetDataObject(strText & ChrW(&HE248), True)
         End Sub
 
-        Private Sub E249_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub E249_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E249.Click
 
             Call sub_rtn(e)
 

@@ -259,77 +259,77 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub E210_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E210_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E210.MouseDown
         E210.Location = New Point(E210.Location.X + 1, E210.Location.Y + 1)
 
     End Sub
 
-    Private Sub E211_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E211_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E211.MouseDown
         E211.Location = New Point(E211.Location.X + 1, E211.Location.Y + 1)
 
     End Sub
 
-    Private Sub E212_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E212_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E212.MouseDown
         E212.Location = New Point(E212.Location.X + 1, E212.Location.Y + 1)
 
     End Sub
 
-    Private Sub E213_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E213_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E213.MouseDown
         E213.Location = New Point(E213.Location.X + 1, E213.Location.Y + 1)
 
     End Sub
 
-    Private Sub E214_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E214_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E214.MouseDown
         E214.Location = New Point(E214.Location.X + 1, E214.Location.Y + 1)
 
     End Sub
 
-    Private Sub E215_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E215_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E215.MouseDown
         E215.Location = New Point(E215.Location.X + 1, E215.Location.Y + 1)
 
     End Sub
 
-    Private Sub E216_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E216_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E216.MouseDown
         E216.Location = New Point(E216.Location.X + 1, E216.Location.Y + 1)
 
     End Sub
 
-    Private Sub E217_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E217_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E217.MouseDown
         E217.Location = New Point(E217.Location.X + 1, E217.Location.Y + 1)
 
     End Sub
 
-    Private Sub E218_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E218_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E218.MouseDown
         E218.Location = New Point(E218.Location.X + 1, E218.Location.Y + 1)
 
     End Sub
 
-    Private Sub E219_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E219_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E219.MouseDown
         E219.Location = New Point(E219.Location.X + 1, E219.Location.Y + 1)
 
     End Sub
 
-    Private Sub E21A_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21A_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21A.MouseDown
         E21A.Location = New Point(E21A.Location.X + 1, E21A.Location.Y + 1)
 
     End Sub
 
-    Private Sub E21B_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21B_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21B.MouseDown
         E21B.Location = New Point(E21B.Location.X + 1, E21B.Location.Y + 1)
 
     End Sub
 
-    Private Sub E21C_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21C_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21C.MouseDown
         E21C.Location = New Point(E21C.Location.X + 1, E21C.Location.Y + 1)
 
     End Sub
 
-    Private Sub E21D_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21D_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21D.MouseDown
         E21D.Location = New Point(E21D.Location.X + 1, E21D.Location.Y + 1)
 
     End Sub
 
-    Private Sub E21E_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21E_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21E.MouseDown
         E21E.Location = New Point(E21E.Location.X + 1, E21E.Location.Y + 1)
 
     End Sub
@@ -348,12 +348,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub E221_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E221_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E221.MouseDown
         E221.Location = New Point(E221.Location.X + 1, E221.Location.Y + 1)
 
     End Sub
 
-    Private Sub E222_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E222_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E222.MouseDown
         E222.Location = New Point(E222.Location.X + 1, E222.Location.Y + 1)
 
     End Sub

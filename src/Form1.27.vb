@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' to the press effect must be repeated in each one, from E223 through E253 and E301 through
     ''' E312, or pictures will react differently.
     ''' </summary>
-    Private Sub E223_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E223_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E223.MouseDown
         ' Location returns a copy of the Point structure, so its X and Y cannot be assigned one at
         ' a time. A new Point is built from the old values and assigned whole, which is what
         ' actually moves the control.
@@ -17,50 +17,50 @@ Partial Public Class Form1
     ''' The handler moves E224 by name and ignores sender. If this method is attached to another
     ''' control's event, E224 still moves and the control that raised the event does not.
     ''' </summary>
-    Private Sub E224_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E224_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E224.MouseDown
         ' e.Button is not read, so a press of the left, right or middle button shifts the picture
         ' in the same way.
         E224.Location = New Point(E224.Location.X + 1, E224.Location.Y + 1)
     End Sub
 
-    Private Sub E225_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E225_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E225.MouseDown
         ' Location is measured in the client coordinates of the control's parent. The one-pixel
         ' step is therefore relative to whatever container holds E225, not to the form or the
         ' screen.
         E225.Location = New Point(E225.Location.X + 1, E225.Location.Y + 1)
     End Sub
 
-    Private Sub E226_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E226_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E226.MouseDown
         ' Assigning Location raises the control's Move and LocationChanged events on every press.
         ' Any code that listens to those events runs once per click.
         E226.Location = New Point(E226.Location.X + 1, E226.Location.Y + 1)
     End Sub
 
-    Private Sub E227_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E227_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E227.MouseDown
         E227.Location = New Point(E227.Location.X + 1, E227.Location.Y + 1)
     End Sub
 
-    Private Sub E228_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E228_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E228.MouseDown
         E228.Location = New Point(E228.Location.X + 1, E228.Location.Y + 1)
     End Sub
 
-    Private Sub E229_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E229_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E229.MouseDown
         E229.Location = New Point(E229.Location.X + 1, E229.Location.Y + 1)
     End Sub
 
-    Private Sub E22A_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E22A_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E22A.MouseDown
         E22A.Location = New Point(E22A.Location.X + 1, E22A.Location.Y + 1)
     End Sub
 
-    Private Sub E22B_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E22B_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E22B.MouseDown
         E22B.Location = New Point(E22B.Location.X + 1, E22B.Location.Y + 1)
     End Sub
 
-    Private Sub E22C_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E22C_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E22C.MouseDown
         E22C.Location = New Point(E22C.Location.X + 1, E22C.Location.Y + 1)
     End Sub
 
-    Private Sub E22D_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E22D_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E22D.MouseDown
         E22D.Location = New Point(E22D.Location.X + 1, E22D.Location.Y + 1)
     End Sub
 

@@ -176,49 +176,49 @@ Partial Public Class Form1
     Private Sub E20F_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E20F.MouseUp
         E20F.Location = New Point(E20F.Location.X - 1, E20F.Location.Y - 1)
     End Sub
-    Private Sub E210_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E210_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E210.MouseUp
         E210.Location = New Point(E210.Location.X - 1, E210.Location.Y - 1)
     End Sub
-    Private Sub E211_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E211_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E211.MouseUp
         E211.Location = New Point(E211.Location.X - 1, E211.Location.Y - 1)
     End Sub
-    Private Sub E212_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E212_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E212.MouseUp
         E212.Location = New Point(E212.Location.X - 1, E212.Location.Y - 1)
     End Sub
-    Private Sub E213_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E213_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E213.MouseUp
         E213.Location = New Point(E213.Location.X - 1, E213.Location.Y - 1)
     End Sub
-    Private Sub E214_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E214_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E214.MouseUp
         E214.Location = New Point(E214.Location.X - 1, E214.Location.Y - 1)
     End Sub
-    Private Sub E215_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E215_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E215.MouseUp
         E215.Location = New Point(E215.Location.X - 1, E215.Location.Y - 1)
     End Sub
-    Private Sub E216_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E216_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E216.MouseUp
         E216.Location = New Point(E216.Location.X - 1, E216.Location.Y - 1)
     End Sub
-    Private Sub E217_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E217_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E217.MouseUp
         E217.Location = New Point(E217.Location.X - 1, E217.Location.Y - 1)
     End Sub
-    Private Sub E218_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E218_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E218.MouseUp
         E218.Location = New Point(E218.Location.X - 1, E218.Location.Y - 1)
     End Sub
-    Private Sub E219_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E219_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E219.MouseUp
         E219.Location = New Point(E219.Location.X - 1, E219.Location.Y - 1)
     End Sub
-    Private Sub E21A_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21A_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21A.MouseUp
         E21A.Location = New Point(E21A.Location.X - 1, E21A.Location.Y - 1)
     End Sub
-    Private Sub E21B_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21B_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21B.MouseUp
         E21B.Location = New Point(E21B.Location.X - 1, E21B.Location.Y - 1)
     End Sub
-    Private Sub E21C_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21C_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21C.MouseUp
         E21C.Location = New Point(E21C.Location.X - 1, E21C.Location.Y - 1)
     End Sub
-    Private Sub E21D_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21D_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21D.MouseUp
         E21D.Location = New Point(E21D.Location.X - 1, E21D.Location.Y - 1)
     End Sub
-    Private Sub E21E_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E21E_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21E.MouseUp
         E21E.Location = New Point(E21E.Location.X - 1, E21E.Location.Y - 1)
     End Sub
     Private Sub E21F_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E21F.MouseUp

@@ -7,57 +7,57 @@ Partial Public Class Form1
     ''' release arrives without that earlier shift, the image drifts up and left by one pixel each
     ''' time.
     ''' </summary>
-    Private Sub E221_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E221_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E221.MouseUp
         ' Location is a Point structure, so its X and Y cannot be assigned one at a time. The
         ' whole Point is rebuilt and assigned back. For example, (40, 12) becomes (39, 11).
         E221.Location = New Point((E221.Location.X - 1), (E221.Location.Y - 1))
     End Sub
 
-    Private Sub E222_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E222_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E222.MouseUp
         E222.Location = New Point((E222.Location.X - 1), (E222.Location.Y - 1))
     End Sub
 
-    Private Sub E223_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E223_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E223.MouseUp
         E223.Location = New Point((E223.Location.X - 1), (E223.Location.Y - 1))
     End Sub
 
-    Private Sub E224_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E224_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E224.MouseUp
         E224.Location = New Point((E224.Location.X - 1), (E224.Location.Y - 1))
     End Sub
 
-    Private Sub E225_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E225_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E225.MouseUp
         E225.Location = New Point((E225.Location.X - 1), (E225.Location.Y - 1))
     End Sub
 
-    Private Sub E226_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E226_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E226.MouseUp
         E226.Location = New Point((E226.Location.X - 1), (E226.Location.Y - 1))
     End Sub
 
-    Private Sub E227_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E227_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E227.MouseUp
         E227.Location = New Point((E227.Location.X - 1), (E227.Location.Y - 1))
     End Sub
 
-    Private Sub E228_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E228_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E228.MouseUp
         E228.Location = New Point((E228.Location.X - 1), (E228.Location.Y - 1))
     End Sub
 
-    Private Sub E229_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E229_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E229.MouseUp
         E229.Location = New Point((E229.Location.X - 1), (E229.Location.Y - 1))
     End Sub
 
-    Private Sub E22A_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E22A_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E22A.MouseUp
         E22A.Location = New Point((E22A.Location.X - 1), (E22A.Location.Y - 1))
     End Sub
 
-    Private Sub E22B_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E22B_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E22B.MouseUp
         E22B.Location = New Point((E22B.Location.X - 1), (E22B.Location.Y - 1))
     End Sub
 
-    Private Sub E22C_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E22C_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E22C.MouseUp
         E22C.Location = New Point((E22C.Location.X - 1), (E22C.Location.Y - 1))
     End Sub
 
-    Private Sub E22D_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub E22D_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E22D.MouseUp
         E22D.Location = New Point((E22D.Location.X - 1), (E22D.Location.Y - 1))
     End Sub
 

@@ -67,4 +67,30 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EveryTileCopiesItsOwnCharacter()
+        Using form = ShowForm()
+            For Each tile In Tiles(form)
+                Clipboard.SetDataObject("Hi", True)
+                Raise(tile, "OnClick", EventArgs.Empty)
+                Dim copied = Clipboard.GetText()
+                Assert.True(copied = ChrW(Convert.ToInt32(tile.Name, 16)), tile.Name & " copied """ & copied & """")
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EveryTileMovesOnePixelWhilePressed()
+        Using form = ShowForm()
+            Dim e As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+            For Each tile In Tiles(form)
+                Dim home = tile.Location
+                Raise(tile, "OnMouseDown", e)
+                Assert.True(tile.Location = New Point(home.X + 1, home.Y + 1), tile.Name & " pressed at " & tile.Location.ToString())
+                Raise(tile, "OnMouseUp", e)
+                Assert.True(tile.Location = home, tile.Name & " released at " & tile.Location.ToString())
+            Next
+        End Using
+    End Sub
+
 End Class
