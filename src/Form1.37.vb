@@ -258,10 +258,10 @@ Partial Public Class Form1
             objData = Clipboard.GetDataObject()
             ' Testing for the text format first keeps a clipboard that holds only images or files
             ' from being read as text; such content leaves an empty string instead.
-            If objData.GetDataPresent(DataFormats.Text) Then
+            If objData IsNot Nothing AndAlso objData.GetDataPresent(DataFormats.UnicodeText) Then
                 ' GetData returns Object. With Option Strict Off the conversion to String happens
                 ' at run time, not at compile time.
-                strText = objData.GetData(System.Windows.Forms.DataFormats.Text)
+                strText = objData.GetData(System.Windows.Forms.DataFormats.UnicodeText)
             Else
                 ' An empty string, not Nothing, marks a clipboard without text.
                 strText = ""

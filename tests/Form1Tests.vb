@@ -51,14 +51,18 @@ Public Class Form1Tests
     Public Sub CtrlClickAppendsToTheClipboardText()
         Using form = ShowForm()
             Dim tile = Tiles(form).Find(Function(t) t.Name = "E002")
+            Raise(Tiles(form).Find(Function(t) t.Name = "E001"), "OnClick", EventArgs.Empty)
             HoldCtrl(True)
             Try
-                Clipboard.SetDataObject("Hi", True)
                 Raise(tile, "OnClick", EventArgs.Empty)
-                Assert.Equal("Hi" & ChrW(&HE002), Clipboard.GetText())
+                Assert.Equal(ChrW(&HE001) & ChrW(&HE002), Clipboard.GetText())
 
                 ' A clipboard that holds only a picture has no text to append to.
                 Clipboard.SetImage(New Bitmap(2, 2))
+                Raise(tile, "OnClick", EventArgs.Empty)
+                Assert.Equal(CStr(ChrW(&HE002)), Clipboard.GetText())
+
+                Clipboard.Clear()
                 Raise(tile, "OnClick", EventArgs.Empty)
                 Assert.Equal(CStr(ChrW(&HE002)), Clipboard.GetText())
             Finally
