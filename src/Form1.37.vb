@@ -249,7 +249,7 @@ Partial Public Class Form1
     ''' strText, so no value from an earlier call survives. The Clipboard class needs the calling
     ''' thread to run in single-threaded apartment mode.
     ''' </summary>
-    Sub sub_rtn(ByVal e As System.EventArgs)
+    Sub ReadTextToAppendTo(ByVal e As System.EventArgs)
         ' ModifierKeys is a bit mask, and the And keeps just the Ctrl bit. Ctrl held together with
         ' Shift or Alt still passes here, while a plain equality test against Keys.Control would
         ' fail.
