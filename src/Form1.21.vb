@@ -808,4 +808,33 @@ Partial Public Class Form1
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE14D), True)
     End Sub
+
+    ''' <summary>
+    ''' Reads the clipboard only if Ctrl is held at the moment of the call, judged from the live
+    ''' keyboard state rather than from any event's data; e is never read. Every path assigns
+    ''' strText, so no value from an earlier call survives. The Clipboard class needs the calling
+    ''' thread to run in single-threaded apartment mode.
+    ''' </summary>
+    Sub ReadTextToAppendTo(ByVal e As System.EventArgs)
+        ' ModifierKeys is a bit mask, and the And keeps just the Ctrl bit. Ctrl held together with
+        ' Shift or Alt still passes here, while a plain equality test against Keys.Control would
+        ' fail.
+        If (System.Windows.Forms.Control.ModifierKeys And Keys.Control) = Keys.Control Then
+            Dim objData As IDataObject
+            objData = Clipboard.GetDataObject()
+            ' Testing for the text format first keeps a clipboard that holds only images or files
+            ' from being read as text; such content leaves an empty string instead.
+            If objData IsNot Nothing AndAlso objData.GetDataPresent(DataFormats.UnicodeText) Then
+                ' GetData returns Object. With Option Strict Off the conversion to String happens
+                ' at run time, not at compile time.
+                strText = objData.GetData(System.Windows.Forms.DataFormats.UnicodeText)
+            Else
+                ' An empty string, not Nothing, marks a clipboard without text.
+                strText = ""
+            End If
+        Else
+            ' Calling without Ctrl held clears any text captured by an earlier call.
+            strText = ""
+        End If
+    End Sub
 End Class

@@ -1,6 +1,62 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Runs for any mouse button, because e.Button is not checked. A right-click also shifts the
+    ''' picture.
+    ''' </summary>
+    Private Sub E001_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E001.MouseDown
+        ' Location returns a copy of the Point structure, so its X and Y cannot be changed in
+        ' place. A new Point has to be built and assigned instead. This moves the picture one
+        ' pixel right and one pixel down within its container; for example, (10, 20) becomes (11,
+        ' 21). Each MouseDown adds one more pixel, and this handler does not move the picture
+        ' back.
+        E001.Location = New System.Drawing.Point(E001.Location.X + 1, E001.Location.Y + 1)
+    End Sub
+    ''' <summary>
+    ''' Same one-pixel pressed-key shift as E001, applied to E002's own Location.
+    ''' </summary>
+    Private Sub E002_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E002.MouseDown
+        E002.Location = New System.Drawing.Point(E002.Location.X + 1, E002.Location.Y + 1)
+    End Sub
+    Private Sub E003_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E003.MouseDown
+        E003.Location = New System.Drawing.Point(E003.Location.X + 1, E003.Location.Y + 1)
+    End Sub
+    Private Sub E004_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E004.MouseDown
+        E004.Location = New System.Drawing.Point(E004.Location.X + 1, E004.Location.Y + 1)
+    End Sub
+    Private Sub E005_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E005.MouseDown
+        E005.Location = New System.Drawing.Point(E005.Location.X + 1, E005.Location.Y + 1)
+    End Sub
+    Private Sub E006_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E006.MouseDown
+        E006.Location = New System.Drawing.Point(E006.Location.X + 1, E006.Location.Y + 1)
+    End Sub
+    Private Sub E007_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E007.MouseDown
+        E007.Location = New System.Drawing.Point(E007.Location.X + 1, E007.Location.Y + 1)
+    End Sub
+    Private Sub E008_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E008.MouseDown
+        E008.Location = New System.Drawing.Point(E008.Location.X + 1, E008.Location.Y + 1)
+    End Sub
+    Private Sub E009_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E009.MouseDown
+        E009.Location = New System.Drawing.Point(E009.Location.X + 1, E009.Location.Y + 1)
+    End Sub
+    Private Sub E00A_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E00A.MouseDown
+        E00A.Location = New System.Drawing.Point(E00A.Location.X + 1, E00A.Location.Y + 1)
+    End Sub
+    Private Sub E00B_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E00B.MouseDown
+        E00B.Location = New System.Drawing.Point(E00B.Location.X + 1, E00B.Location.Y + 1)
+    End Sub
+    Private Sub E00C_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E00C.MouseDown
+        E00C.Location = New System.Drawing.Point(E00C.Location.X + 1, E00C.Location.Y + 1)
+    End Sub
+    ''' <summary>
+    ''' Last of the pressed-key handlers. Each picture box that should shift on press needs its own
+    ''' handler like this, with both the Handles target and the Location reads naming that same box.
+    ''' </summary>
+    Private Sub E00D_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E00D.MouseDown
+        E00D.Location = New System.Drawing.Point(E00D.Location.X + 1, E00D.Location.Y + 1)
+    End Sub
+
 #Region " E00 Emotive unicode "
     '-----------------------------------------------------------------------------------------------------------
     'E00E handles the image click and changes the position

@@ -1,6 +1,66 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Release handler for E001. It subtracts one from each coordinate of whatever the current
+    ''' position is and restores no stored value. From (10, 20), one release gives (9, 19). The
+    ''' control ends up back where it began only if this step exactly undoes an equal press step on
+    ''' the same control. Changing the size of one step without the other leaves a lasting drift of
+    ''' the difference on every click.
+    ''' </summary>
+    Private Sub E001_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E001.MouseUp
+        ' Location can go below zero here with repeated releases, for example from (0, 0) to (-1,
+        ' -1). A negative value is accepted and places the control partly outside the top-left of
+        ' its container's client area, where that part is clipped. No bound is checked, so the
+        ' position keeps moving for as long as the handler keeps firing.
+        E001.Location = New Point(E001.Location.X - 1, E001.Location.Y - 1)
+    End Sub
+
+    ''' <summary>
+    ''' The release handlers from here through E00B repeat the E001 pattern exactly, each bound by
+    ''' its own Handles clause and each ignoring the button and click count in e. Any release on one
+    ''' of these controls moves it up and left by one pixel in each direction, however the press
+    ''' that preceded it was handled.
+    ''' </summary>
+    Private Sub E002_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E002.MouseUp
+        E002.Location = New Point(E002.Location.X - 1, E002.Location.Y - 1)
+    End Sub
+
+    Private Sub E003_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E003.MouseUp
+        E003.Location = New Point(E003.Location.X - 1, E003.Location.Y - 1)
+    End Sub
+
+    Private Sub E004_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E004.MouseUp
+        E004.Location = New Point(E004.Location.X - 1, E004.Location.Y - 1)
+    End Sub
+
+    Private Sub E005_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E005.MouseUp
+        E005.Location = New Point(E005.Location.X - 1, E005.Location.Y - 1)
+    End Sub
+
+    Private Sub E006_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E006.MouseUp
+        E006.Location = New Point(E006.Location.X - 1, E006.Location.Y - 1)
+    End Sub
+
+    Private Sub E007_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E007.MouseUp
+        E007.Location = New Point(E007.Location.X - 1, E007.Location.Y - 1)
+    End Sub
+
+    Private Sub E008_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E008.MouseUp
+        E008.Location = New Point(E008.Location.X - 1, E008.Location.Y - 1)
+    End Sub
+
+    Private Sub E009_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E009.MouseUp
+        E009.Location = New Point(E009.Location.X - 1, E009.Location.Y - 1)
+    End Sub
+
+    Private Sub E00A_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E00A.MouseUp
+        E00A.Location = New Point(E00A.Location.X - 1, E00A.Location.Y - 1)
+    End Sub
+
+    Private Sub E00B_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E00B.MouseUp
+        E00B.Location = New Point(E00B.Location.X - 1, E00B.Location.Y - 1)
+    End Sub
 
     ''' <summary>
     ''' This runs for any button, whether left, right or middle, because e.Button is never checked.
