@@ -65,7 +65,6 @@ Partial Public Class Form1
 
     Private Sub E00A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E00A.Click
         ReadTextToAppendTo(e)
-        ' Hex letters in the control name keep counting: 65536 - 8182 = 57354 = &HE00A.
         Clipboard.SetDataObject(strText & ChrW(&HE00A), True)
     End Sub
 
@@ -95,7 +94,6 @@ Partial Public Class Form1
 
     Private Sub E010_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E010.Click
         ReadTextToAppendTo(e)
-        ' 65536 - 8176 = 57360 = &HE010, sixteen code points after E000.
         Clipboard.SetDataObject(strText & ChrW(&HE010), True)
     End Sub
 
@@ -171,7 +169,6 @@ Partial Public Class Form1
     End Sub
     Private Sub E020_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E020.Click
         ReadTextToAppendTo(e)
-        ' 65536 - 8160 = 57376 = &HE020.
         Clipboard.SetDataObject(strText & ChrW(&HE020), True)
     End Sub
     Private Sub E021_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E021.Click
@@ -316,7 +313,6 @@ Partial Public Class Form1
     End Sub
     Private Sub E040_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E040.Click
         ReadTextToAppendTo(e)
-        ' 65536 - 8128 = 57408 = &HE040.
         Clipboard.SetDataObject(strText & ChrW(&HE040), True)
     End Sub
     Private Sub E041_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E041.Click
@@ -433,96 +429,80 @@ Partial Public Class Form1
     End Sub
     Private Sub E05A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E05A.Click
         ReadTextToAppendTo(e)
-        ' Last handler of the first run: 65536 - 8102 = 57434 = &HE05A. No handler here produces
-        ' E05B through E100, so the next control jumps straight to E101.
+        ' Last handler of the first run. No handler here produces E05B through E100, so the next
+        ' control jumps straight to E101.
         Clipboard.SetDataObject(strText & ChrW(&HE05A), True)
     End Sub
     ''' <summary>
-    ''' The second run starts at 65536 - 7935 = 57601 = &amp;HE101. This method name does not follow
-    ''' the control name. Only the Handles E101.Click clause connects it to the symbol, so renaming
-    ''' the method changes nothing, but removing the clause leaves E101 with no click response.
+    ''' The second run starts at &amp;HE101.
     ''' </summary>
-    Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E101.Click
+    Private Sub E101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E101.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE101), True)
     End Sub
-    ''' <summary>
-    ''' PictureBox14_Click is bound to E102 (65536 - 7934 = 57602 = &amp;HE102). The PictureBox
-    ''' number has no relation to the code point; go by the Handles clause.
-    ''' </summary>
-    Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E102.Click
+    Private Sub E102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E102.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE102), True)
     End Sub
-    Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E103.Click
+    Private Sub E103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E103.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE103), True)
     End Sub
 
-    ''' <summary>
-    ''' PictureBox6 handles E104 (65536 - 7932 = &amp;HE104). The PictureBox names run 15, 14, 13, 6
-    ''' to 12, then 1 to 5, while the code points rise by one each time.
-    ''' </summary>
-    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E104.Click
+    Private Sub E104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E104.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE104), True)
     End Sub
 
-    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E105.Click
+    Private Sub E105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E105.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE105), True)
     End Sub
 
-    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E106.Click
+    Private Sub E106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E106.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE106), True)
     End Sub
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E107.Click
+    Private Sub E107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E107.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE107), True)
     End Sub
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E108.Click
+    Private Sub E108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E108.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE108), True)
     End Sub
-    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E109.Click
+    Private Sub E109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E109.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE109), True)
     End Sub
 
-    Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10A.Click
+    Private Sub E10A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10A.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE10A), True)
     End Sub
 
-    ''' <summary>
-    ''' PictureBox1 handles E10B: 65536 - 7925 = 57611 = &amp;HE10B.
-    ''' </summary>
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10B.Click
+    Private Sub E10B_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10B.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE10B), True)
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10C.Click
+    Private Sub E10C_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10C.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE10C), True)
     End Sub
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10D.Click
+    Private Sub E10D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10D.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE10D), True)
     End Sub
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10E.Click
+    Private Sub E10E_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10E.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE10E), True)
     End Sub
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10F.Click
+    Private Sub E10F_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E10F.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE10F), True)
     End Sub
 
-    ''' <summary>
-    ''' From here on, handler names match their controls again: 65536 - 7920 = 57616 = &amp;HE110.
-    ''' </summary>
     Private Sub E110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E110.Click
         ReadTextToAppendTo(e)
         Clipboard.SetDataObject(strText & ChrW(&HE110), True)
@@ -741,7 +721,6 @@ Partial Public Class Form1
 
     Private Sub E140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E140.Click
         ReadTextToAppendTo(e)
-        ' 65536 - 7872 = 57664 = &HE140.
         Clipboard.SetDataObject(strText & ChrW(&HE140), True)
     End Sub
     Private Sub E141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E141.Click
@@ -799,7 +778,7 @@ Partial Public Class Form1
         Clipboard.SetDataObject(strText & ChrW(&HE14C), True)
     End Sub
     ''' <summary>
-    ''' Final symbol: 65536 - 7859 = 57677 = &amp;HE14D. The two runs cover &amp;HE001-&amp;HE05A
+    ''' Final symbol: &amp;HE14D. The two runs cover &amp;HE001-&amp;HE05A
     ''' and &amp;HE101-&amp;HE14D, which is 90 + 77 = 167 handlers. All of these lie in the Unicode
     ''' Private Use Area U+E000-U+F8FF, so how a receiving application shows them depends on its
     ''' font.
