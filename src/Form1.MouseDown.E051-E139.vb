@@ -1,6 +1,5 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-#Region "IDEA"
 
     ''' <summary>
     ''' Makes picture E051 look pressed in by moving it one pixel right and one pixel down when a
@@ -245,5 +244,4 @@ Partial Public Class Form1
     Private Sub E139_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles E139.MouseDown
         E139.Location = New Point(E139.Location.X + 1, E139.Location.Y + 1)
     End Sub
-#End Region
 End Class
